@@ -1,0 +1,49 @@
+Partial Class FormMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CopyrightToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents FichierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AProposToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnregistrerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bgw_chargement As System.ComponentModel.BackgroundWorker
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParametresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Barre_outils As System.Windows.Forms.ToolStrip
+    Friend WithEvents Pt_Zoom_Out As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Zoom_In As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_DragAndDrop As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Default As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Cible_Quete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Quete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Alien_Boss As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Alien As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Bete_Boss As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Bete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Logo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Canon As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Bataille As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Instance As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_SurplusMilitaire As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Ingenierie As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Hopital As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Cantine As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Instructeur As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Vehicule As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Control As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Site As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Vendeur_General As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Vendeur_Medical As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Vendeur_Armure As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Vendeur_Arme As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Balise As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Embarquement As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Teleporteur As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Portail As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Pt_Autres As System.Windows.Forms.ToolStripButton
+End Class
