@@ -149,6 +149,40 @@ Partial Public Class FormMaster
         FormParametres.ShowDialog()
     End Sub
 
+    Public Sub ActiveBgw()
+        Try
+            TreeView_Map.Nodes.Clear()
+            bgw_chargement.RunWorkerAsync()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub bgw_chargement_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgw_chargement.DoWork
+        InitTreeView(STR_CONFIG_MAPS, CType(sender, System.ComponentModel.BackgroundWorker))
+    End Sub
+    Private Sub bgw_chargement_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles bgw_chargement.ProgressChanged
+        Try
+            TreeView_Map.Nodes.Add(CType(e.UserState, TreeNode))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Asks whether to save the personal database (Yes saves it), then quits. BOOL_MAJ is cleared
+    ''' first, so the closing that follows does not ask again.
+    ''' </summary>
+    Public Sub SaveAndQuit()
+        Try
+            If MsgBox(INSTANCE_LANGUE.Map_MessageSauvegarde, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                FormLoader.Sauvegarder()
+            End If
+            BOOL_MAJ = False
+            SetCloseForm()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
 #End Region
 
 End Class

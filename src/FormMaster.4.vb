@@ -576,4 +576,302 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
     End Function
 
 
+    ''CHARGEMENT DE LA MAP ET DE SES POINTS
+    '-----------------------------------------------------------------------
+
+    ''' <summary>
+    ''' Reads the map node's Tag (fields in CONST_MAP_* order) into STR_MAP_*, shows the map's
+    ''' picture and sets the transposition so that the top left pixel is (XMIN, YMAX) and the
+    ''' bottom right one (XMAX, YMIN).
+    ''' </summary>
+    Public Sub ChargeMapInfos(ByVal MyPictureBox As PictureBox)
+        Try
+            Dim arr_map As Object = Split(MyPictureBox.Tag, STR_TAB_SEPARATEUR)
+            STR_MAP_PLANETE = arr_map(CONST_MAP_PLANETE)
+            STR_MAP_REGION = arr_map(CONST_MAP_REGION)
+            STR_MAP_ID = arr_map(CONST_MAP_ID)
+            STR_MAP_TAG = arr_map(CONST_MAP_TAG)
+            STR_MAP_XMIN = GetStringToDouble(arr_map(CONST_MAP_XMIN))
+            STR_MAP_YMAX = GetStringToDouble(arr_map(CONST_MAP_YMAX))
+            STR_MAP_XMAX = GetStringToDouble(arr_map(CONST_MAP_XMAX))
+            STR_MAP_YMIN = GetStringToDouble(arr_map(CONST_MAP_YMIN))
+            STR_MAP_TITRE_FR = arr_map(CONST_MAP_TITRE_FR)
+            STR_MAP_TITRE_ENG = arr_map(CONST_MAP_TITRE_ENG)
+
+            'L'image est lue par un flux (Image.FromFile ne prend pas les chemins avec \ sous Mono)
+            STR_MAP_CHEMIN = STR_REPERTOIRE_MAPS & STR_MAP_TAG & ".jpg"
+            MyPictureBox.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(STR_MAP_CHEMIN)))
+            CoeffZoom = 1D
+            ClicZoom = 0
+            INT_FORMAT_PIX_X = MyPictureBox.Image.Width
+            INT_FORMAT_PIX_Y = MyPictureBox.Image.Height
+            MyPictureBox.Size = New Size(INT_FORMAT_PIX_X, INT_FORMAT_PIX_Y)
+            ChargeTransposition(INT_FORMAT_PIX_X, INT_FORMAT_PIX_Y)
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    'Calcule X0, Y0, TXX et TXY pour une image de la taille donnée
+    Private Sub ChargeTransposition(ByVal IntLargeur As Integer, ByVal IntHauteur As Integer)
+        STR_MAP_TXX = (STR_MAP_XMAX - STR_MAP_XMIN) / IntLargeur
+        STR_MAP_X0 = -STR_MAP_XMIN / STR_MAP_TXX
+        STR_MAP_TXY = (STR_MAP_YMAX - STR_MAP_YMIN) / IntHauteur
+        STR_MAP_Y0 = STR_MAP_YMAX / STR_MAP_TXY
+    End Sub
+
+    ''' <summary>
+    ''' Reads the central and personal databases from disk (unsaved changes are dropped) and the
+    ''' types of points, and keeps the highest personal ID of the map.
+    ''' </summary>
+    Public Sub ChargeBdd()
+        DATASET_TYPES_POINTS = AccesData.LireBdd(STR_CHEMIN_TYPES_POINTS)
+        DATASET_CENTRALEBDD = AccesData.LireBdd(STR_CHEMIN_CENTRALEBDD)
+        DATASET_MYBDD = AccesData.LireBdd(STR_CHEMIN_MYBDD)
+        IntIdMaxPerso = 0
+        For Each ROW_POINT As DataRow In AccesData.TablePoints(DATASET_MYBDD, STR_MAP_TAG).Rows
+            IntIdMaxPerso = Max(IntIdMaxPerso, CInt(ROW_POINT(CONST_POINT_ID)))
+        Next
+        BOOL_MAJ = False
+    End Sub
+
+    ''' <summary>
+    ''' Puts the map's points on it: those of the ticked databases whose TYPE is in StrFiltrePoints
+    ''' (empty means every type). With BoolRecherche, only the titles that contain
+    ''' StrFiltreRechercheTitre, listed in DataGridView_Result as well.
+    ''' </summary>
+    Public Sub AffichePoints(ByVal BoolRecherche As Boolean)
+        PictureBox_Map.Controls.Clear()
+        Dim IntNo As Integer = 0
+        For Each ds As DataSet In New DataSet() {DATASET_CENTRALEBDD, DATASET_MYBDD}
+            If (ds Is DATASET_CENTRALEBDD AndAlso Not BoolFiltreUseBddCentrale) OrElse (ds Is DATASET_MYBDD AndAlso Not BoolFiltreUseBddPerso) Then Continue For
+            If Not ds.Tables.Contains(STR_MAP_TAG) Then Continue For
+            For Each ROW_POINT As DataRow In ds.Tables(STR_MAP_TAG).Rows
+                If StrFiltrePoints <> "" AndAlso Not StrFiltrePoints.Contains(" " & ROW_POINT(CONST_POINT_TYPE) & STR_FILTRE_SEPARATEUR) Then Continue For
+                If BoolRecherche Then
+                    If Not TexteLangue(ROW_POINT, "TITRE_").ToUpper.Contains(StrFiltreRechercheTitre) Then Continue For
+                    IntNo += 1
+                    DataGridView_Result.Rows.Add(IntNo, ROW_POINT(CONST_POINT_ID), ROW_POINT(CONST_POINT_TYPE), ROW_POINT(CONST_POINT_COORDONNEES_X), ROW_POINT(CONST_POINT_COORDONNEES_Y), TexteLangue(ROW_POINT, "TITRE_"))
+                End If
+                AffichePoint(ROW_POINT)
+            Next
+        Next
+    End Sub
+
+    'Texte d'une colonne (TITRE_ ou COMMENTAIRES_) dans la langue en cours
+    Private Function TexteLangue(ByVal ROW_POINT As DataRow, ByVal StrColonne As String) As String
+        Return ROW_POINT(StrColonne & INSTANCE_LANGUE.Code_Langue).ToString
+    End Function
+
+    ''' <summary>
+    ''' Shows one point as its type's icon; the PictureBox's Tag is the point's row, whose DataSet
+    ''' tells the database.
+    ''' </summary>
+    Public Function AffichePoint(ByVal ROW_POINT As DataRow) As PictureBox
+        Dim PICT_POINT As New PictureBox
+        PICT_POINT.SizeMode = PictureBoxSizeMode.AutoSize
+        PICT_POINT.Image = My.Resources.Resource_Points.ResourceManager.GetObject(ROW_POINT(CONST_POINT_TYPE).ToString)
+        PICT_POINT.Tag = ROW_POINT
+        PICT_POINT.ContextMenuStrip = ContextMenuStrip_Map
+        AddHandler PICT_POINT.MouseEnter, AddressOf Point_MouseEnter
+        AddHandler PICT_POINT.MouseLeave, AddressOf Point_MouseLeave
+        PictureBox_Map.Controls.Add(PICT_POINT)
+        PlacePoint(PICT_POINT)
+        Return PICT_POINT
+    End Function
+
+    'Place l'icône d'un point au pixel de ses coordonnées (inverse de CoordonneesTr)
+    Private Sub PlacePoint(ByVal PICT_POINT As PictureBox)
+        Dim ROW_POINT As DataRow = PICT_POINT.Tag
+        Dim DblX As Double = GetStringToDouble(ROW_POINT(CONST_POINT_COORDONNEES_X)) / STR_MAP_TXX + STR_MAP_X0
+        Dim DblY As Double = STR_MAP_Y0 - GetStringToDouble(ROW_POINT(CONST_POINT_COORDONNEES_Y)) / STR_MAP_TXY
+        PICT_POINT.Location = New Point(CInt(DblX) - PICT_POINT.Width \ 2, CInt(DblY) - PICT_POINT.Height \ 2)
+    End Sub
+
+    Private Sub Point_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim PICT_POINT As PictureBox = sender
+            Dim ROW_POINT As DataRow = PICT_POINT.Tag
+            PictureBox_Bulle.Image = PICT_POINT.Image
+            Label_TitreBulle.Text = TexteLangue(ROW_POINT, "TITRE_")
+            Label_DetailBulle.Text = TexteLangue(ROW_POINT, "COMMENTAIRES_")
+            If Label_DetailBulle.Text = "" Then Label_DetailBulle.Text = STR_POINT_SS_COMMENTAIRES
+            Panel_InfoBulle.Location = Me.PointToClient(PICT_POINT.PointToScreen(New Point(PICT_POINT.Width, PICT_POINT.Height)))
+            Panel_InfoBulle.Visible = True
+            Panel_InfoBulle.BringToFront()
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    Private Sub Point_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        Panel_InfoBulle.Visible = False
+    End Sub
+
+    ''OUTILS DE LA TOOLBAR SUR LA MAP
+    '-----------------------------------------------------------------------
+
+    Private Sub PictureBox_Map_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox_Map.MouseDown
+        PT_DEPLACER_DEPART = e.Location
+    End Sub
+
+    'Outil déplacer : la carte suit la souris tant que le bouton gauche est enfoncé
+    Private Sub PictureBox_Map_Deplacer(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox_Map.MouseMove
+        If STR_CURSORS_EN_COURS_TAG = "T_DEPLACER" AndAlso e.Button = MouseButtons.Left Then
+            Panel_Map.AutoScrollPosition = New Point(-Panel_Map.AutoScrollPosition.X - (e.X - PT_DEPLACER_DEPART.X), -Panel_Map.AutoScrollPosition.Y - (e.Y - PT_DEPLACER_DEPART.Y))
+        End If
+    End Sub
+
+    Private Sub PictureBox_Map_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox_Map.MouseClick
+        Try
+            If e.Button <> MouseButtons.Left Then Exit Sub
+            Select Case STR_CURSORS_EN_COURS_TAG
+                Case "T_ZOOM_IN"
+                    Zoom(e.Location, True)
+                Case "T_ZOOM_OUT"
+                    Zoom(e.Location, False)
+                Case "T_DEFAUT", "T_DEPLACER", Nothing
+                Case Else
+                    'Outil point : le tag est le type du point à placer
+                    AjoutPoint(e.X, e.Y)
+            End Select
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Multiplies (or divides) CoeffZoom by COEFF_ZOOM_PAS, resizes the picture, moves the points
+    ''' and keeps the clicked spot under the mouse.
+    ''' </summary>
+    Private Sub Zoom(ByVal PtClic As Point, ByVal BoolZoomIn As Boolean)
+        Dim DecAncienCoeff As Decimal = CoeffZoom
+        If BoolZoomIn Then
+            CoeffZoom = CoeffZoom * COEFF_ZOOM_PAS
+            ClicZoom += 1
+        Else
+            CoeffZoom = CoeffZoom / COEFF_ZOOM_PAS
+            ClicZoom -= 1
+        End If
+        Dim PtPanel As New Point(PtClic.X + PictureBox_Map.Left, PtClic.Y + PictureBox_Map.Top)
+        PictureBox_Map.Size = New Size(CInt(INT_FORMAT_PIX_X * CoeffZoom), CInt(INT_FORMAT_PIX_Y * CoeffZoom))
+        ChargeTransposition(PictureBox_Map.Width, PictureBox_Map.Height)
+        For Each PICT_POINT As PictureBox In PictureBox_Map.Controls
+            PlacePoint(PICT_POINT)
+        Next
+        Panel_Map.AutoScrollPosition = New Point(CInt(PtClic.X * CoeffZoom / DecAncienCoeff) - PtPanel.X, CInt(PtClic.Y * CoeffZoom / DecAncienCoeff) - PtPanel.Y)
+    End Sub
+
+    'Nouveau point personnel du type de l'outil en cours, aux coordonnées cliquées
+    Private Sub AjoutPoint(ByVal IntX As Integer, ByVal IntY As Integer)
+        Dim arr_coord As Object = Split(CoordonneesTr(IntX, IntY), STR_TAB_SEPARATEUR_COORDS)
+        Dim TABLE_POINTS As DataTable = AccesData.TablePoints(DATASET_MYBDD, STR_MAP_TAG)
+        Dim ROW_POINT As DataRow = TABLE_POINTS.NewRow
+        For Each COLONNE As DataColumn In TABLE_POINTS.Columns
+            ROW_POINT(COLONNE) = ""
+        Next
+        ROW_POINT(CONST_POINT_ID) = IntIdMaxPerso + 1
+        ROW_POINT(CONST_POINT_VERROU) = "false"
+        ROW_POINT(CONST_POINT_TYPE) = STR_CURSORS_EN_COURS_TAG
+        ROW_POINT(CONST_POINT_COORDONNEES_X) = arr_coord(0)
+        ROW_POINT(CONST_POINT_COORDONNEES_Y) = arr_coord(1)
+        ROW_POINT(CONST_POINT_LOGIN_INSERT) = My.Settings.User_Login
+        If FormEdition.Editer(ROW_POINT) Then
+            TABLE_POINTS.Rows.Add(ROW_POINT)
+            IntIdMaxPerso += 1
+            AffichePoint(ROW_POINT)
+            BOOL_MAJ = True
+        End If
+    End Sub
+
+    ''MENU CONTEXTUEL D'UN POINT
+    '-----------------------------------------------------------------------
+
+    Private Sub ContextMenuStrip_Map_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip_Map.Opening
+        Try
+            PICT_POINT_TO_EDIT = ContextMenuStrip_Map.SourceControl
+            Dim ROW_POINT As DataRow = PICT_POINT_TO_EDIT.Tag
+            TitreToolStripMenuItem.Text = TexteLangue(ROW_POINT, "TITRE_")
+            CoordonneeXToolStripMenuItem.Text = "x : " & ROW_POINT(CONST_POINT_COORDONNEES_X).ToString
+            CoordonneeYToolStripMenuItem.Text = "y : " & ROW_POINT(CONST_POINT_COORDONNEES_Y).ToString
+            DetailsCommentairesToolStripMenuItem.Text = TexteLangue(ROW_POINT, "COMMENTAIRES_")
+            If DetailsCommentairesToolStripMenuItem.Text = "" Then DetailsCommentairesToolStripMenuItem.Text = STR_POINT_SS_COMMENTAIRES
+            LogininsertToolStripMenuItem.Text = ROW_POINT(CONST_POINT_LOGIN_INSERT).ToString
+            LoginupdateToolStripMenuItem.Text = ROW_POINT(CONST_POINT_LOGIN_UPDATE).ToString
+
+            'Les points de la base centrale sont en lecture seule
+            Dim BoolPerso As Boolean = ROW_POINT.Table.DataSet Is DATASET_MYBDD
+            ModifierToolStripMenuItem.Enabled = BoolPerso
+            ProposerToolStripMenuItem.Enabled = BoolPerso
+            SupprimerToolStripMenuItem.Enabled = BoolPerso AndAlso Not CBool(ROW_POINT(CONST_POINT_VERROU))
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    Private Sub ModifierToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModifierToolStripMenuItem.Click
+        Try
+            Dim ROW_POINT As DataRow = PICT_POINT_TO_EDIT.Tag
+            If FormEdition.Editer(ROW_POINT) Then
+                ROW_POINT(CONST_POINT_LOGIN_UPDATE) = My.Settings.User_Login
+                PICT_POINT_TO_EDIT.Image = My.Resources.Resource_Points.ResourceManager.GetObject(ROW_POINT(CONST_POINT_TYPE).ToString)
+                PlacePoint(PICT_POINT_TO_EDIT)
+                BOOL_MAJ = True
+            End If
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    Private Sub SupprimerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SupprimerToolStripMenuItem.Click
+        Try
+            Dim ROW_POINT As DataRow = PICT_POINT_TO_EDIT.Tag
+            ROW_POINT.Table.Rows.Remove(ROW_POINT)
+            PictureBox_Map.Controls.Remove(PICT_POINT_TO_EDIT)
+            PICT_POINT_TO_EDIT.Dispose()
+            Panel_InfoBulle.Visible = False
+            BOOL_MAJ = True
+        Catch ex As Exception
+            Dim Message As String = ex.Message
+            MsgBox(Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Proposes the personal point to the web service with the account of the settings. The
+    ''' answer is the proposal's number when accepted, -1 for a wrong login or password, 0 when the
+    ''' point is refused.
+    ''' </summary>
+    Private Sub ProposerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProposerToolStripMenuItem.Click
+        Try
+            Dim ROW_POINT As DataRow = PICT_POINT_TO_EDIT.Tag
+            Dim IntTypeId As Integer = 0
+            For Each ROW_TYPE As DataRow In DATASET_TYPES_POINTS.Tables(0).Rows
+                If ROW_TYPE("TAG").ToString = ROW_POINT(CONST_POINT_TYPE).ToString Then IntTypeId = CInt(ROW_TYPE("TPT_ID"))
+            Next
+            Dim WS As New WsPointUser.WsPointUser
+            Dim IntResultat As Integer = CInt(WS.AjoutPoint("", My.Settings.User_Login, My.Settings.User_Pwd, CInt(STR_MAP_ID), IntTypeId, _
+                ROW_POINT(CONST_POINT_COORDONNEES_X).ToString, ROW_POINT(CONST_POINT_COORDONNEES_Y).ToString, _
+                ROW_POINT(CONST_POINT_TITRE_FR).ToString, ROW_POINT(CONST_POINT_TITRE_ENG).ToString, _
+                ROW_POINT(CONST_POINT_COMMENTAIRES_FR).ToString, ROW_POINT(CONST_POINT_COMMENTAIRES_ENG).ToString, _
+                True, False, False, Now, CInt(ROW_POINT(CONST_POINT_ID))))
+            Select Case IntResultat
+                Case Is > 0
+                    MsgBox(INSTANCE_LANGUE.Edition_Ok_AjoutWeb)
+                Case -1
+                    MsgBox(INSTANCE_LANGUE.Edition_Erreur_Identification)
+                Case Else
+                    MsgBox(INSTANCE_LANGUE.Edition_Erreur_AjoutWeb)
+            End Select
+        Catch ex As Exception
+            MsgBox(INSTANCE_LANGUE.Edition_Erreur_AjoutWeb & vbCrLf & ex.Message)
+        End Try
+    End Sub
+
+
 End Class

@@ -93,6 +93,11 @@ Partial Public Class FormMaster
     Public DATASET_TYPES_POINTS As New DataSet
 #End Region
 
+#Region "Bases de points chargées"
+    Public DATASET_CENTRALEBDD As DataSet 'Base centrale (lecture seule)
+    Public DATASET_MYBDD As DataSet 'Base personnelle
+#End Region
+
 #Region "Déclaration variable curseurs"
     Public STR_REPERTOIRE_CURSORS As String = Application.StartupPath & "\Cursors\" 'Répertoire dans lequel sont stockés les fichiers curseurs.
     ''' <summary>
@@ -262,6 +267,9 @@ Partial Public Class FormMaster
     ''' factor disagree.
     ''' </summary>
     Dim ClicZoom As Integer = 0
+    Const COEFF_ZOOM_PAS As Decimal = 1.25D 'Facteur appliqué à chaque clic de zoom
+
+    Dim PT_DEPLACER_DEPART As Point 'Point de départ du déplacement de la carte
 
     ''' <summary>
     ''' Created once with the form and reused, so tables added to it stay until they are explicitly
