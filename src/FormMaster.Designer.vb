@@ -281,7 +281,7 @@ Partial Class FormMaster
         '
         Me.Label_Coord.AutoSize = False
         Me.Label_Coord.Name = "Label_Coord"
-        Me.Label_Coord.Size = New System.Drawing.Size(200, 17)
+        Me.Label_Coord.Size = New System.Drawing.Size(300, 17)
         Me.Label_Coord.Text = "Coordonnées (x ; y) : 0 ; 0"
         Me.Label_Coord.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
