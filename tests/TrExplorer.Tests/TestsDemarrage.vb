@@ -1,0 +1,51 @@
+Imports Tr_Explorer
+
+Public Class TestsDemarrage
+
+    <Theory>
+    <InlineData("FR", "Plaines du Nord")>
+    <InlineData("ENG", "Northern Plains")>
+    Public Sub Demarrage_RemplitLArbreDesMapsDansLaLangue(ByVal StrLangue As String, ByVal StrTitreMap As String)
+        Global.Tr_Explorer.My.MySettings.Default.Code_Langue = StrLangue
+        Dim f As FormMaster = Demarre()
+        Global.Tr_Explorer.My.MySettings.Default.Code_Langue = "FR"
+        Assert.Equal({"Aurelia", "Boreas"}, f.TreeView_Map.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal(StrTitreMap, f.TreeView_Map.Nodes(0).Nodes(0).Nodes(0).Text)
+        Assert.False(f.Pt_Zoom_In.Enabled)
+        Assert.False(f.Button_Chercher.Enabled)
+        Ferme(f)
+    End Sub
+
+    <Fact>
+    Public Sub Parametres_EnregistreLangueEtCompte()
+        Dim f As FormMaster = Demarre()
+        Dim StrMessage As String = Nothing
+        Repond(Sub(fenetre)
+                   Dim p As FormParametres = fenetre
+                   p.ComboBox_Langue.SelectedIndex = 1
+                   p.TextBox_Login.Text = "pilote"
+                   p.TextBox_Pwd.Text = "secret"
+                   Repond(Sub(boite) StrMessage = TexteMessage(boite))
+                   p.Button_Enregistrer.PerformClick()
+               End Sub)
+        f.ParametresToolStripMenuItem.PerformClick()
+        With Global.Tr_Explorer.My.MySettings.Default
+            Assert.Equal(FormMaster.INSTANCE_LANGUE.Param_SelectLangueMessage, StrMessage)
+            Assert.Equal("ENG", .Code_Langue)
+            Assert.Equal("pilote", .User_Login)
+            Assert.Equal("secret", .User_Pwd)
+            'Annuler laisse les paramètres
+            Repond(Sub(fenetre)
+                       CType(fenetre, FormParametres).TextBox_Login.Text = "autre"
+                       CType(fenetre, FormParametres).Button_Annuler.PerformClick()
+                   End Sub)
+            f.ParametresToolStripMenuItem.PerformClick()
+            Assert.Equal("pilote", .User_Login)
+            .Code_Langue = "FR"
+            .User_Login = ""
+            .User_Pwd = ""
+        End With
+        Ferme(f)
+    End Sub
+
+End Class
