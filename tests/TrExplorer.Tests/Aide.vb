@@ -13,9 +13,10 @@ Module Aide
     Public ReadOnly DOSSIER As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
     Public ReadOnly DOSSIER_DATA As String = IO.Path.Combine(DOSSIER, "Data")
 
-    'Démarre la fenêtre principale et attend que l'arbre des maps soit rempli
-    Public Function Demarre() As FormMaster
+    'Démarre la fenêtre principale dans la langue donnée et attend que l'arbre des maps soit rempli
+    Public Function Demarre(Optional ByVal StrLangue As String = "FR") As FormMaster
         RestaureBdd()
+        Global.Tr_Explorer.My.MySettings.Default.Code_Langue = StrLangue
         Dim f As FormMaster = Global.Tr_Explorer.My.MyProject.Forms.FormMaster
         For Each champ As FieldInfo In GetType(FormMaster).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
             If champ.FieldType Is GetType(String) AndAlso CStr(champ.GetValue(f)) Like Application.StartupPath & "*" Then

@@ -6,9 +6,7 @@ Public Class TestsDemarrage
     <InlineData("FR", "Plaines du Nord")>
     <InlineData("ENG", "Northern Plains")>
     Public Sub Demarrage_RemplitLArbreDesMapsDansLaLangue(ByVal StrLangue As String, ByVal StrTitreMap As String)
-        Global.Tr_Explorer.My.MySettings.Default.Code_Langue = StrLangue
-        Dim f As FormMaster = Demarre()
-        Global.Tr_Explorer.My.MySettings.Default.Code_Langue = "FR"
+        Dim f As FormMaster = Demarre(StrLangue)
         Assert.Equal({"Aurelia", "Boreas"}, f.TreeView_Map.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
         Assert.Equal(StrTitreMap, f.TreeView_Map.Nodes(0).Nodes(0).Nodes(0).Text)
         Assert.False(f.Pt_Zoom_In.Enabled)
@@ -44,6 +42,7 @@ Public Class TestsDemarrage
             .Code_Langue = "FR"
             .User_Login = ""
             .User_Pwd = ""
+            .Save()
         End With
         Ferme(f)
     End Sub
