@@ -89,6 +89,15 @@ Module Aide
         Return liste
     End Function
 
+    'Ouvre le menu du point de ce titre comme un clic droit sous Mono (qui donne d'abord la source), rend l'icône du point
+    Public Function Menu(ByVal f As FormMaster, ByVal StrTitre As String) As PictureBox
+        Dim pict As PictureBox = f.PictureBox_Map.Controls.Cast(Of PictureBox).First(Function(c) CType(c.Tag, DataRow)("TITRE_FR").ToString = StrTitre)
+        Appelle(f.ContextMenuStrip_Map, "SetSourceControl", pict)
+        f.ContextMenuStrip_Map.Show(pict, New Point(2, 2))
+        f.ContextMenuStrip_Map.Close()
+        Return pict
+    End Function
+
     Public Function Titres(ByVal f As FormMaster) As String
         Return String.Join(",", Points(f).Select(Function(r) r("TITRE_FR").ToString).OrderBy(Function(s) s))
     End Function

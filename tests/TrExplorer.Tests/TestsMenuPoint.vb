@@ -2,15 +2,6 @@ Imports Tr_Explorer
 
 Public Class TestsMenuPoint
 
-    'Ouvre le menu du point de ce titre comme un clic droit sous Mono (qui donne d'abord la source), rend l'icône du point
-    Private Function Menu(ByVal f As FormMaster, ByVal StrTitre As String) As PictureBox
-        Dim pict As PictureBox = f.PictureBox_Map.Controls.Cast(Of PictureBox).First(Function(c) CType(c.Tag, DataRow)("TITRE_FR").ToString = StrTitre)
-        Appelle(f.ContextMenuStrip_Map, "SetSourceControl", pict)
-        f.ContextMenuStrip_Map.Show(pict, New Point(2, 2))
-        f.ContextMenuStrip_Map.Close()
-        Return pict
-    End Function
-
     Private Function Actifs(ByVal f As FormMaster) As Boolean()
         Return {f.ModifierToolStripMenuItem.Enabled, f.SupprimerToolStripMenuItem.Enabled, f.ProposerToolStripMenuItem.Enabled}
     End Function
