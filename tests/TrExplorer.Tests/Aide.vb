@@ -15,7 +15,7 @@ Module Aide
 
     'Démarre la fenêtre principale dans la langue donnée et attend que l'arbre des maps soit rempli
     Public Function Demarre(Optional ByVal StrLangue As String = "FR") As FormMaster
-        RestaureBdd()
+        Ferme(Nothing)
         Global.Tr_Explorer.My.MySettings.Default.Code_Langue = StrLangue
         Dim f As FormMaster = Global.Tr_Explorer.My.MyProject.Forms.FormMaster
         For Each champ As FieldInfo In GetType(FormMaster).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
@@ -34,7 +34,7 @@ Module Aide
         IO.File.WriteAllText(IO.Path.Combine(DOSSIER_DATA, "MYBDD.xml"), StrOrigine)
     End Sub
 
-    'Libère les fenêtres du programme (un test suivant peut tourner sur un autre fil)
+    'Libère les fenêtres du programme (un test suivant peut tourner sur un autre fil, ou suivre un test en échec)
     Public Sub Ferme(ByVal f As FormMaster)
         With Global.Tr_Explorer.My.MyProject.Forms
             .FormEdition = Nothing

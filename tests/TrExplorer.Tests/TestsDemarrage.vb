@@ -47,4 +47,33 @@ Public Class TestsDemarrage
         Ferme(f)
     End Sub
 
+    <Fact>
+    Public Sub APropos_MontreTitreVersionEtDescription()
+        Dim f As FormMaster = Demarre()
+        Dim StrTextes() As String = Nothing
+        Repond(Sub(fenetre)
+                   Dim boite As AboutBox = fenetre
+                   StrTextes = {boite.Text, boite.Label_Version.Text, boite.TextBox_Description.Text}
+                   boite.Button_OK.PerformClick()
+               End Sub)
+        f.AProposToolStripMenuItem.PerformClick()
+        Assert.Equal({"A propos de TR Explorer", "Version 1.0.0.0", FormMaster.INSTANCE_LANGUE.APropos_Description}, StrTextes)
+        Ferme(f)
+    End Sub
+
+    <Fact>
+    Public Sub Quitter_ApresUneModification_DemandeEtEnregistre()
+        Dim f As FormMaster = Demarre()
+        OuvreMap(f, "PLAINES_NORD")
+        Menu(f, "Chef des pillards")
+        f.SupprimerToolStripMenuItem.PerformClick()
+        Dim StrMessage As String = Nothing
+        Repond(Sub(boite) StrMessage = TexteMessage(boite, DialogResult.Yes))
+        f.QuitterToolStripMenuItem.PerformClick()
+        Assert.Equal(FormMaster.INSTANCE_LANGUE.Map_MessageSauvegarde, StrMessage)
+        Assert.DoesNotContain("Chef des pillards", IO.File.ReadAllText(IO.Path.Combine(DOSSIER_DATA, "MYBDD.xml")))
+        Assert.True(f.IsDisposed)
+        Ferme(f)
+    End Sub
+
 End Class

@@ -44,13 +44,19 @@ Public Class TestsOutils
     End Sub
 
     <Fact>
-    Public Sub Deplacer_FaitDefilerLaCarte()
+    Public Sub DeplacerEtMolette_FontDefilerLaCarte()
         Dim f As FormMaster = Demarre()
         OuvreMap(f, "PLAINES_NORD")
         f.Pt_DragAndDrop.PerformClick()
         Appelle(f.PictureBox_Map, "OnMouseDown", Clic(300, 300))
         Appelle(f.PictureBox_Map, "OnMouseMove", Clic(260, 300))
         Assert.Equal(40, -f.Panel_Map.AutoScrollPosition.X)
+        f.Pt_Zoom_In.PerformClick()
+        Appelle(f.PictureBox_Map, "OnMouseClick", Clic(0, 0))
+        f.Panel_Map.AutoScrollPosition = New Point(0, 0)
+        'Un cran de molette vers soi descend (de 40 pixels, en plus du défilement du panneau)
+        Appelle(f.Panel_Map, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 10, 10, -120))
+        Assert.InRange(-f.Panel_Map.AutoScrollPosition.Y, 40, 750)
         Ferme(f)
     End Sub
 
