@@ -76,4 +76,19 @@ Public Class TestsDemarrage
         Ferme(f)
     End Sub
 
+    <Fact>
+    Public Sub Fermer_SansModification_GardeLaTailleEtQuitte()
+        Dim f As FormMaster = Demarre()
+        f.Size = New Size(900, 600)
+        f.Close()
+        Assert.True(f.IsDisposed)
+        With Global.Tr_Explorer.My.MySettings.Default
+            Assert.Equal(New Size(900, 600), .FormMasterSize)
+            Assert.False(.FormMasterMaxSize)
+            .FormMasterSize = New Size(1054, 666)
+            .Save()
+        End With
+        Ferme(f)
+    End Sub
+
 End Class
