@@ -151,7 +151,6 @@ Partial Public Class FormMaster
 
     Public Sub ActiveBgw()
         Try
-            TreeView_Map.Nodes.Clear()
             bgw_chargement.RunWorkerAsync()
         Catch ex As Exception
             MsgBox(ex.Message)
