@@ -664,6 +664,17 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
         Return ROW_POINT(StrColonne & INSTANCE_LANGUE.Code_Langue).ToString
     End Function
 
+    'Commentaires dans la langue en cours, ou STR_POINT_SS_COMMENTAIRES s'il n'y en a pas
+    Private Function CommentairesPoint(ByVal ROW_POINT As DataRow) As String
+        CommentairesPoint = TexteLangue(ROW_POINT, "COMMENTAIRES_")
+        If CommentairesPoint = "" Then CommentairesPoint = STR_POINT_SS_COMMENTAIRES
+    End Function
+
+    'Icône du type du point (Resource_Points, nommée par le TYPE)
+    Private Function IconePoint(ByVal ROW_POINT As DataRow) As Image
+        Return My.Resources.Resource_Points.ResourceManager.GetObject(ROW_POINT(CONST_POINT_TYPE).ToString)
+    End Function
+
     ''' <summary>
     ''' Shows one point as its type's icon; the PictureBox's Tag is the point's row, whose DataSet
     ''' tells the database.
@@ -671,7 +682,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
     Public Function AffichePoint(ByVal ROW_POINT As DataRow) As PictureBox
         Dim PICT_POINT As New PictureBox
         PICT_POINT.SizeMode = PictureBoxSizeMode.AutoSize
-        PICT_POINT.Image = My.Resources.Resource_Points.ResourceManager.GetObject(ROW_POINT(CONST_POINT_TYPE).ToString)
+        PICT_POINT.Image = IconePoint(ROW_POINT)
         PICT_POINT.Tag = ROW_POINT
         PICT_POINT.ContextMenuStrip = ContextMenuStrip_Map
         AddHandler PICT_POINT.MouseEnter, AddressOf Point_MouseEnter
@@ -695,8 +706,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             Dim ROW_POINT As DataRow = PICT_POINT.Tag
             PictureBox_Bulle.Image = PICT_POINT.Image
             Label_TitreBulle.Text = TexteLangue(ROW_POINT, "TITRE_")
-            Label_DetailBulle.Text = TexteLangue(ROW_POINT, "COMMENTAIRES_")
-            If Label_DetailBulle.Text = "" Then Label_DetailBulle.Text = STR_POINT_SS_COMMENTAIRES
+            Label_DetailBulle.Text = CommentairesPoint(ROW_POINT)
             Panel_InfoBulle.Location = Me.PointToClient(PICT_POINT.PointToScreen(New Point(PICT_POINT.Width, PICT_POINT.Height)))
             Panel_InfoBulle.Visible = True
             Panel_InfoBulle.BringToFront()
@@ -797,8 +807,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             TitreToolStripMenuItem.Text = TexteLangue(ROW_POINT, "TITRE_")
             CoordonneeXToolStripMenuItem.Text = "x : " & ROW_POINT(CONST_POINT_COORDONNEES_X).ToString
             CoordonneeYToolStripMenuItem.Text = "y : " & ROW_POINT(CONST_POINT_COORDONNEES_Y).ToString
-            DetailsCommentairesToolStripMenuItem.Text = TexteLangue(ROW_POINT, "COMMENTAIRES_")
-            If DetailsCommentairesToolStripMenuItem.Text = "" Then DetailsCommentairesToolStripMenuItem.Text = STR_POINT_SS_COMMENTAIRES
+            DetailsCommentairesToolStripMenuItem.Text = CommentairesPoint(ROW_POINT)
             LogininsertToolStripMenuItem.Text = ROW_POINT(CONST_POINT_LOGIN_INSERT).ToString
             LoginupdateToolStripMenuItem.Text = ROW_POINT(CONST_POINT_LOGIN_UPDATE).ToString
 
@@ -818,7 +827,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             Dim ROW_POINT As DataRow = PICT_POINT_TO_EDIT.Tag
             If FormEdition.Editer(ROW_POINT) Then
                 ROW_POINT(CONST_POINT_LOGIN_UPDATE) = My.Settings.User_Login
-                PICT_POINT_TO_EDIT.Image = My.Resources.Resource_Points.ResourceManager.GetObject(ROW_POINT(CONST_POINT_TYPE).ToString)
+                PICT_POINT_TO_EDIT.Image = IconePoint(ROW_POINT)
                 PlacePoint(PICT_POINT_TO_EDIT)
                 BOOL_MAJ = True
             End If
