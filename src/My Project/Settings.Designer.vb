@@ -1,6 +1,6 @@
 Namespace My
 
-    'Paramètres de l'application (valeurs par défaut dans app.config)
+    'Paramètres de l'application : valeurs par défaut dans les attributs, adresse du service aussi dans app.config
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase

@@ -16,6 +16,7 @@ Module Aide
     'Démarre la fenêtre principale dans la langue donnée et attend que l'arbre des maps soit rempli
     Public Function Demarre(Optional ByVal StrLangue As String = "FR") As FormMaster
         Ferme(Nothing)
+        ConfigDuProgramme()
         Global.Tr_Explorer.My.MySettings.Default.Code_Langue = StrLangue
         Dim f As FormMaster = Global.Tr_Explorer.My.MyProject.Forms.FormMaster
         For Each champ As FieldInfo In GetType(FormMaster).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
@@ -27,6 +28,18 @@ Module Aide
         Attend(Function() f.TreeView_Map.Nodes.Count = 2)
         Return f
     End Function
+
+    'Sous Mono, les paramètres de l'utilisateur s'enregistrent et se relisent par-dessus la configuration de l'assembly
+    'd'entrée (TrExplorer.exe.config pour le programme) ; l'hôte de test n'en a pas et prendrait celle de System.dll
+    Private Sub ConfigDuProgramme()
+        Dim fournisseur As Object = Global.Tr_Explorer.My.MySettings.Default.Providers("LocalFileSettingsProvider")
+        Dim impl As Object = fournisseur.GetType.GetField("impl", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fournisseur)
+        impl.GetType.GetMethod("CreateExeMap", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(impl, Nothing)
+        Dim carte As Configuration.ExeConfigurationFileMap = impl.GetType.GetField("exeMapCurrent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(impl)
+        If carte.ExeConfigFilename = IO.Path.Combine(DOSSIER, "TrExplorer.exe.config") Then Exit Sub
+        carte.ExeConfigFilename = IO.Path.Combine(DOSSIER, "TrExplorer.exe.config")
+        Global.Tr_Explorer.My.MySettings.Default.Reload()
+    End Sub
 
     'Remet la base personnelle livrée (les tests écrivent MYBDD.xml)
     Public Sub RestaureBdd()

@@ -28,6 +28,8 @@ Public Class TestsDemarrage
                End Sub)
         f.ParametresToolStripMenuItem.PerformClick()
         With Global.Tr_Explorer.My.MySettings.Default
+            'Ce que lira le prochain démarrage
+            .Reload()
             Assert.Equal(FormMaster.INSTANCE_LANGUE.Param_SelectLangueMessage, StrMessage)
             Assert.Equal("ENG", .Code_Langue)
             Assert.Equal("pilote", .User_Login)
@@ -83,6 +85,7 @@ Public Class TestsDemarrage
         f.Close()
         Assert.True(f.IsDisposed)
         With Global.Tr_Explorer.My.MySettings.Default
+            .Reload()
             Assert.Equal(New Size(900, 600), .FormMasterSize)
             Assert.False(.FormMasterMaxSize)
             .FormMasterSize = New Size(1054, 666)

@@ -15,11 +15,11 @@ Public Class TestsProposer
         IO.File.Delete(StrPropositions)
         WsPointUserStub.Service.Ecoute(port, StrComptes, StrPropositions)
 
+        Dim f As FormMaster = Demarre()
         Dim reglages As Global.Tr_Explorer.My.MySettings = Global.Tr_Explorer.My.MySettings.Default
         reglages("Tr_Explorer_WsPointUser_WsPointUser") = "http://localhost:" & port & "/WebServices/WsPointUser.asmx"
         reglages.User_Login = "testeur"
         reglages.User_Pwd = "motdepasse"
-        Dim f As FormMaster = Demarre()
         OuvreMap(f, "PLAINES_NORD")
         Menu(f, "Chef des pillards")
         Dim StrMessage As String = Nothing
