@@ -147,6 +147,7 @@ Partial Public Class FormMaster
 
     Private Sub ParametresToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParametresToolStripMenuItem.Click
         FormParametres.ShowDialog()
+        FormParametres.Dispose()
     End Sub
 
     Public Sub ActiveBgw()
