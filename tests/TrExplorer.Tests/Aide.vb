@@ -36,8 +36,9 @@ Module Aide
         Dim impl As Object = fournisseur.GetType.GetField("impl", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fournisseur)
         impl.GetType.GetMethod("CreateExeMap", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(impl, Nothing)
         Dim carte As Configuration.ExeConfigurationFileMap = impl.GetType.GetField("exeMapCurrent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(impl)
-        If carte.ExeConfigFilename = IO.Path.Combine(DOSSIER, "TrExplorer.exe.config") Then Exit Sub
-        carte.ExeConfigFilename = IO.Path.Combine(DOSSIER, "TrExplorer.exe.config")
+        Dim StrConfig As String = IO.Path.Combine(DOSSIER, "TrExplorer.exe.config")
+        If carte.ExeConfigFilename = StrConfig Then Exit Sub
+        carte.ExeConfigFilename = StrConfig
         Global.Tr_Explorer.My.MySettings.Default.Reload()
     End Sub
 
