@@ -275,7 +275,7 @@ Public Class Class_Langues
                 Me.Param_ProxyUrl = "Url Proxy"
                 Me.Param_ProxyPort = "Port"
                 Me.Param_ProxyDomaine = "Domaine"
-                Me.Param_SelectLangueMessage = "The language change will be reflected in next restart of the software."
+                Me.Param_SelectLangueMessage = "Le changement de langue sera pris en compte au prochain redémarrage."
                 ' The leading space is part of the value in both branches. Trimming it in one
                 ' language only makes the two languages render differently.
                 Me.Param_TitreFenetre = " Paramètres"
@@ -454,7 +454,13 @@ Public Class Class_Langues
                 Me.UpdaterMajTelechargerSoft = "An update soft most recent available. Want to download ?"
                 Me.UpdaterMajAnnulerSoft = "Update soft ... Withdrawn"
                 Me.UpdaterMajErreurSoft = "Checking existance for updating soft ... Error"
+                Me.UpdaterMajVerifSoft = "Checking existance for updating soft ... Ongoing"
+                Me.UpdaterMajTrouveSoft = "Update soft ... Found"
                 Me.UpdaterMajNetSoft = "Opening you web navigator to carto.example... Ongoing"
+                Me.UpdaterNettoyageBddPerso = "Cleaning your personal database ... Ongoing"
+                Me.UpdaterNettoyageBddPersoTermine = "Cleaning your personal database ... Completed"
+                Me.UpdaterSauvegardeBddPerso = "Saving your personal database ... Ongoing"
+                Me.UpdaterSauvegardeBddPersoTermine = "Saving your personal database ... Completed"
                 'Parametres
                 Me.Param_SelectLangue = "Select language"
                 Me.Param_SelectLangueFr = "French"
@@ -467,7 +473,7 @@ Public Class Class_Langues
                 Me.Param_ProxyUrl = "Proxy Url"
                 Me.Param_ProxyPort = "Port"
                 Me.Param_ProxyDomaine = "Domain"
-                Me.Param_SelectLangueMessage = "Le changement de langue sera pris en compte au prochain redémarrage."
+                Me.Param_SelectLangueMessage = "The language change will be reflected in next restart of the software."
                 Me.Param_TitreFenetre = " Parameters"
                 Me.Param_Annuler = "Cancel"
                 Me.Param_Enregistrer = "Save my parameters"
