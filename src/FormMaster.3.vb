@@ -212,7 +212,8 @@ Partial Public Class FormMaster
             ' Me.Cursor is read here, so every caller must assign the new cursor before calling
             ' this method. The handlers do it in that order. When a cursor file fails to load, the
             ' exception is raised before this call, so the previously recorded tool stays in
-            ' place.
+            ' place. The replaced tool's cursor was loaded from its file and is released here.
+            If STR_CURSORS_EN_COURS IsNot Nothing AndAlso STR_CURSORS_EN_COURS IsNot Me.Cursor AndAlso STR_CURSORS_EN_COURS IsNot Cursors.Default Then STR_CURSORS_EN_COURS.Dispose()
             STR_CURSORS_EN_COURS = Me.Cursor
             ' The title is copied when the tool is picked. After a later language reload it keeps
             ' the old wording until another tool is clicked.
