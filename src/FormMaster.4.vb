@@ -598,9 +598,11 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             STR_MAP_TITRE_FR = arr_map(CONST_MAP_TITRE_FR)
             STR_MAP_TITRE_ENG = arr_map(CONST_MAP_TITRE_ENG)
 
-            'L'image est lue par un flux (Image.FromFile ne prend pas les chemins avec \ sous Mono), puis copiée
+            'L'image est lue par un flux (Image.FromFile ne prend pas les chemins avec \ sous Mono), puis copiée et libérée
             STR_MAP_CHEMIN = STR_REPERTOIRE_MAPS & STR_MAP_TAG & ".jpg"
-            MyPictureBox.Image = New Bitmap(Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(STR_MAP_CHEMIN))))
+            Using ImageLue As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(STR_MAP_CHEMIN)))
+                MyPictureBox.Image = New Bitmap(ImageLue)
+            End Using
             CoeffZoom = 1D
             ClicZoom = 0
             INT_FORMAT_PIX_X = MyPictureBox.Image.Width
