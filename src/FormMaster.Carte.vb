@@ -19,61 +19,55 @@ Partial Public Class FormMaster
             ' A missing or unreadable point.cur throws here, so the message box shows and
             ' SetCursor is never reached; the cursor and the selected button stay unchanged. The
             ' handlers below repeat this with the same file.
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Pt_Cible_Quete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Cible_Quete.Click
         Try
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Pt_Bete_Boss_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Bete_Boss.Click
         Try
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Pt_Canon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Canon.Click
         Try
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Pt_Vehicule_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Vehicule.Click
         Try
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Pt_InfoZone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Info_Zone.Click
         Try
-            MyBase.Cursor = New System.Windows.Forms.Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
-            SetCursor(CType(sender, ToolStripButton))
+            Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
+            SetCursor(sender)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -126,8 +120,7 @@ Partial Public Class FormMaster
             End If
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -203,8 +196,7 @@ Partial Public Class FormMaster
             ds.Dispose()
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -259,8 +251,7 @@ Partial Public Class FormMaster
             FormLoader.ReChargement()
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -284,8 +275,7 @@ Partial Public Class FormMaster
 
             End Select
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -404,8 +394,7 @@ Partial Public Class FormMaster
             FormLoader.ReChargement()
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -426,8 +415,7 @@ Partial Public Class FormMaster
             FormLoader.Rechercher()
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -458,8 +446,7 @@ Partial Public Class FormMaster
 
             End With
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -479,19 +466,17 @@ Partial Public Class FormMaster
             newV = CInt(Panel_Map.VerticalScroll.Value - e.Delta / 3)
             ' AutoScrollPosition is set with positive offsets, which is why the scroll bar Values
             ' are used here.
-            Panel_Map.AutoScrollPosition = New Point(CInt(Panel_Map.HorizontalScroll.Value), newV)
+            Panel_Map.AutoScrollPosition = New Point(Panel_Map.HorizontalScroll.Value, newV)
 
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Public Function GetStringToDouble(ByVal value As String)
         ' The input is parsed with ciClone's number rules and turned back into text with the
         ' current culture, so the decimal separator in the result may differ from the input.
-        value = CStr(Convert.ToDouble(value, ciClone))
-        Return value
+        Return CStr(Convert.ToDouble(value, ciClone))
     End Function
 
     Public Function TexteCoordonnees(ByVal StrX As String, ByVal StrY As String)
@@ -519,14 +504,13 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
         Dim arr_coord As Object
         Try
 
-            MyBase.Cursor = STR_CURSORS_EN_COURS
+            Me.Cursor = STR_CURSORS_EN_COURS
             ' arr_coord(0) is x and arr_coord(1) is y. CoordonneesTr always returns exactly two
             ' parts, including on failure.
             arr_coord = Split(CoordonneesTr(e.X, e.Y), STR_TAB_SEPARATEUR_COORDS)
             Label_Coord.Text = TexteCoordonnees(arr_coord(0), arr_coord(1))
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -610,8 +594,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             MyPictureBox.Size = New Size(INT_FORMAT_PIX_X, INT_FORMAT_PIX_Y)
             ChargeTransposition(INT_FORMAT_PIX_X, INT_FORMAT_PIX_Y)
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -713,8 +696,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             Panel_InfoBulle.Visible = True
             Panel_InfoBulle.BringToFront()
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -750,8 +732,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
                     AjoutPoint(e.X, e.Y)
             End Select
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -819,8 +800,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             ProposerToolStripMenuItem.Enabled = BoolPerso
             SupprimerToolStripMenuItem.Enabled = BoolPerso AndAlso Not CBool(ROW_POINT(CONST_POINT_VERROU))
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -834,8 +814,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
                 BOOL_MAJ = True
             End If
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -848,8 +827,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
             Panel_InfoBulle.Visible = False
             BOOL_MAJ = True
         Catch ex As Exception
-            Dim Message As String = ex.Message
-            MsgBox(Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
