@@ -62,7 +62,7 @@ Partial Public Class FormMaster
         End Try
     End Sub
 
-    Private Sub Pt_InfoZone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Info_Zone.Click
+    Private Sub Pt_Info_Zone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Info_Zone.Click
         Try
             Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")
             SetCursor(sender)
@@ -504,7 +504,7 @@ Private Sub PictureBox_Map_MouseHover(ByVal sender As Object, ByVal e As System.
         Dim arr_coord As Object
         Try
 
-            Me.Cursor = STR_CURSORS_EN_COURS
+            Me.Cursor = CURSOR_EN_COURS
             ' arr_coord(0) is x and arr_coord(1) is y. CoordonneesTr always returns exactly two
             ' parts, including on failure.
             arr_coord = Split(CoordonneesTr(e.X, e.Y), STR_TAB_SEPARATEUR_COORDS)

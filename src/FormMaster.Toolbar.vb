@@ -213,8 +213,8 @@ Partial Public Class FormMaster
             ' this method. The handlers do it in that order. When a cursor file fails to load, the
             ' exception is raised before this call, so the previously recorded tool stays in
             ' place. The replaced tool's cursor was loaded from its file and is released here.
-            If STR_CURSORS_EN_COURS IsNot Nothing AndAlso STR_CURSORS_EN_COURS IsNot Me.Cursor AndAlso STR_CURSORS_EN_COURS IsNot Cursors.Default Then STR_CURSORS_EN_COURS.Dispose()
-            STR_CURSORS_EN_COURS = Me.Cursor
+            If CURSOR_EN_COURS IsNot Nothing AndAlso CURSOR_EN_COURS IsNot Me.Cursor AndAlso CURSOR_EN_COURS IsNot Cursors.Default Then CURSOR_EN_COURS.Dispose()
+            CURSOR_EN_COURS = Me.Cursor
             ' The title is copied when the tool is picked. After a later language reload it keeps
             ' the old wording until another tool is clicked.
             STR_CURSORS_EN_COURS_TITRE = myToolStripButton.Text
@@ -296,7 +296,7 @@ Partial Public Class FormMaster
         End Try
     End Sub
 
-    Private Sub Pt_quete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Quete.Click
+    Private Sub Pt_Quete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pt_Quete.Click
         Try
             'YOU CAN STORE CUSTOM .CUR FILES FROM A FOLDER :
             Me.Cursor = New Cursor(STR_REPERTOIRE_CURSORS & "point.cur")

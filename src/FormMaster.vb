@@ -100,10 +100,7 @@ Partial Public Class FormMaster
 
 #Region "Déclaration variable curseurs"
     Public STR_REPERTOIRE_CURSORS As String = Application.StartupPath & "\Cursors\" 'Répertoire dans lequel sont stockés les fichiers curseurs.
-    ''' <summary>
-    ''' Holds a Cursor object, not a string, despite the prefix.
-    ''' </summary>
-    Public STR_CURSORS_EN_COURS As Cursor 'Curseur en cours de chargement
+    Public CURSOR_EN_COURS As Cursor 'Curseur en cours de chargement
     Public STR_CURSORS_EN_COURS_TAG As String '- Tag dans le but d'identifier le curseur en cours, car 2 curseur on le même nom
     '- et obligation d'identifier si la tag du nom ou contient un - ou un _ (point ou ligne)
     Public STR_CURSORS_EN_COURS_TITRE As String 'Titre de la tag en cours (AFIN DE LE RETROUVER PLUS FACILEMENT DANS LE TREEVIEW)
