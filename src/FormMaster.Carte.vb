@@ -172,12 +172,12 @@ Partial Public Class FormMaster
 
 #End Region
 
-                                ' The map Tag packs ten fields separated by "¤", in this order:
+                                ' The map Tag packs ten fields separated by STR_TAB_SEPARATEUR, in this order:
                                 ' planet Tag, region Tag, map Id, map Tag, XMIN, YMAX, XMAX, YMIN,
                                 ' TITRE_FR, TITRE_ENG. The Y bounds come before and after the X
-                                ' maximum, not side by side. A "¤" inside any value would shift
+                                ' maximum, not side by side. A separator inside any value would shift
                                 ' every later field.
-                                Node_Map_exemple.Tag = ROW_PLANETE("Tag").ToString & "¤" & ROW_REGION("Tag").ToString & "¤" & ROW_MAP("Id").ToString & "¤" & ROW_MAP("Tag").ToString & "¤" & ROW_MAP("XMIN") & "¤" & ROW_MAP("YMAX") & "¤" & ROW_MAP("XMAX") & "¤" & ROW_MAP("YMIN") & "¤" & ROW_MAP("TITRE_FR").ToString & "¤" & ROW_MAP("TITRE_ENG").ToString
+                                Node_Map_exemple.Tag = ROW_PLANETE("Tag").ToString & STR_TAB_SEPARATEUR & ROW_REGION("Tag").ToString & STR_TAB_SEPARATEUR & ROW_MAP("Id").ToString & STR_TAB_SEPARATEUR & ROW_MAP("Tag").ToString & STR_TAB_SEPARATEUR & ROW_MAP("XMIN") & STR_TAB_SEPARATEUR & ROW_MAP("YMAX") & STR_TAB_SEPARATEUR & ROW_MAP("XMAX") & STR_TAB_SEPARATEUR & ROW_MAP("YMIN") & STR_TAB_SEPARATEUR & ROW_MAP("TITRE_FR").ToString & STR_TAB_SEPARATEUR & ROW_MAP("TITRE_ENG").ToString
 
                                 Node_Map_exemple.ImageIndex = 2
                                 Node_Map_exemple.SelectedImageIndex = 2
@@ -428,21 +428,21 @@ Partial Public Class FormMaster
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
                 .ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable
 
-                MyDataGridView.Columns(0).HeaderText = "N°"
-                MyDataGridView.Columns(0).Name = "No"
-                MyDataGridView.Columns(0).Visible = True
+                MyDataGridView.Columns(CST_NO).HeaderText = "N°"
+                MyDataGridView.Columns(CST_NO).Name = "No"
+                MyDataGridView.Columns(CST_NO).Visible = True
 
-                MyDataGridView.Columns(1).Name = "Point_Id"
-                MyDataGridView.Columns(1).Visible = False
+                MyDataGridView.Columns(CST_ID_POINT).Name = "Point_Id"
+                MyDataGridView.Columns(CST_ID_POINT).Visible = False
 
-                MyDataGridView.Columns(2).HeaderText = "Type"
-                MyDataGridView.Columns(2).Name = "Type"
+                MyDataGridView.Columns(CST_TYPE_POINT).HeaderText = "Type"
+                MyDataGridView.Columns(CST_TYPE_POINT).Name = "Type"
 
-                MyDataGridView.Columns(3).Name = "x"
-                MyDataGridView.Columns(4).Name = "y"
+                MyDataGridView.Columns(CST_COORD_X).Name = "x"
+                MyDataGridView.Columns(CST_COORD_Y).Name = "y"
 
-                MyDataGridView.Columns(5).HeaderText = INSTANCE_LANGUE.ListeCartesFiltres_TitreColonne
-                MyDataGridView.Columns(5).Name = "Titre"
+                MyDataGridView.Columns(CST_TITRE_POINT).HeaderText = INSTANCE_LANGUE.ListeCartesFiltres_TitreColonne
+                MyDataGridView.Columns(CST_TITRE_POINT).Name = "Titre"
 
             End With
         Catch ex As Exception

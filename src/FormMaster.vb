@@ -112,8 +112,8 @@ Partial Public Class FormMaster
     Private Const CST_NO As Integer = 0
 
     ''' <summary>
-    ''' Column indexes into the tree-view map table. They must match the column order of that table,
-    ''' with index 0 taken by CST_NO.
+    ''' Column indexes of the search results (DataGridView_Result), in the order DataGridviewColonnes
+    ''' sets its columns, with index 0 taken by CST_NO.
     ''' </summary>
     Private Const CST_ID_POINT As Integer = 1
     Private Const CST_TYPE_POINT As Integer = 2
