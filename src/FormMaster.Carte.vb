@@ -85,8 +85,8 @@ Partial Public Class FormMaster
 
                 'On vérifie que le fichier cfg est complet, cad qu'il a eut les descriptions correctes des containers
                 If BOOL_MAJ Then
-                    ' BOOL_MAJ marks an incomplete cfg file. The user may still load the map or
-                    ' cancel here.
+                    ' BOOL_MAJ marks changes to the open map that are not saved yet. The user may
+                    ' load the new map and lose them, or cancel here.
                     If MsgBox(INSTANCE_LANGUE.ListeCartesFiltres_MessageChargement, MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                         Exit Sub
                     End If

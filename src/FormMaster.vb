@@ -223,7 +223,7 @@ Partial Public Class FormMaster
     Private INT_FORMAT_PIX_Y As Integer
     Private IntIdMaxPerso As Integer
     ''' <summary>
-    ''' False until set elsewhere.
+    ''' Set when the personal database has changes not yet saved to MYBDD.xml.
     ''' </summary>
     Public BOOL_MAJ As Boolean = False
 
