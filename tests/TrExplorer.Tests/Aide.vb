@@ -112,6 +112,12 @@ Module Aide
         Return pict
     End Function
 
+    'Centre de l'icône du point de ce titre
+    Public Function Centre(ByVal f As FormMaster, ByVal StrTitre As String) As Point
+        Dim pict As Control = f.PictureBox_Map.Controls.Cast(Of Control).First(Function(c) CType(c.Tag, DataRow)("TITRE_FR").ToString = StrTitre)
+        Return New Point(pict.Left + pict.Width \ 2, pict.Top + pict.Height \ 2)
+    End Function
+
     Public Function Titres(ByVal f As FormMaster) As String
         Return String.Join(",", Points(f).Select(Function(r) r("TITRE_FR").ToString).OrderBy(Function(s) s))
     End Function

@@ -2,12 +2,6 @@ Imports Tr_Explorer
 
 Public Class TestsMap
 
-    'Centre de l'icône du point de ce titre
-    Private Function Centre(ByVal f As FormMaster, ByVal StrTitre As String) As Point
-        Dim pict As Control = f.PictureBox_Map.Controls.Cast(Of Control).First(Function(c) CType(c.Tag, DataRow)("TITRE_FR").ToString = StrTitre)
-        Return New Point(pict.Left + pict.Width \ 2, pict.Top + pict.Height \ 2)
-    End Function
-
     <Fact>
     Public Sub OuvrirMap_AfficheSesPointsAuxBonsPixels()
         Dim f As FormMaster = Demarre()

@@ -10,8 +10,8 @@ Public Class TestsOutils
         Appelle(f.PictureBox_Map, "OnMouseClick", Clic(400, 300))
         Assert.Equal(New Size(1000, 750), f.PictureBox_Map.Size)
         'La balise (1000 ; -200) reste sous ses coordonnées
-        Dim balise As Control = f.PictureBox_Map.Controls.Cast(Of Control).First(Function(c) CType(c.Tag, DataRow)("TYPE").ToString = "BALISE")
-        Assert.Equal("1000.0;-200.0", f.CoordonneesTr(balise.Left + balise.Width \ 2, balise.Top + balise.Height \ 2))
+        Dim balise As Point = Centre(f, "Balise de la colline")
+        Assert.Equal("1000.0;-200.0", f.CoordonneesTr(balise.X, balise.Y))
         Assert.Equal("1500.0;-400.0", f.CoordonneesTr(1000, 750))
         f.Pt_Zoom_Out.PerformClick()
         Appelle(f.PictureBox_Map, "OnMouseClick", Clic(500, 375))
